@@ -133,9 +133,9 @@ Public Class frmMain
         Dim i As Integer
 
         mintErrorCount = 0
-        SetUpFormForNewGame()
         ' Keeps trying puzzles in order until one loads, unless the player declines.
         Do
+            SetUpFormForNewGame()
             GetNextPuzzle()
             blnLoaded = LoadPuzzleIntoInterface()
             If blnLoaded = False Then
