@@ -300,14 +300,14 @@ Public Class frmMain
 
         ' The index is advanced before use, so the saved value is always the last puzzle shown.
         If mintLastPuzzle = UBound(maudtPuzzleRec) Then
-            mintLastPuzzle = 1
+            mintLastPuzzle = 0
         Else
             mintLastPuzzle = mintLastPuzzle + 1
         End If
         ' The space added here marks the end of the last word when the puzzle is laid out.
         mstrPuzzle = maudtPuzzleRec(mintLastPuzzle).Puzzle & " "
         ' If no clue code matches, the clue label keeps the text from the previous game.
-        For i = 1 To UBound(maudtClueRec)
+        For i = 0 To UBound(maudtClueRec)
             If maudtClueRec(i).ClueCode = maudtPuzzleRec(mintLastPuzzle).Clue Then
                 lblClue.Text = "Clue: " & maudtClueRec(i).ClueDescription
                 Exit Sub

@@ -121,6 +121,20 @@ Public Class GameTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NewGameCyclesThroughEveryPuzzleInFileOrderEachWithItsOwnClue()
+        WriteGameData({"""HELLO WORLD"",1", """GOOD MORNING"",1", """CAT"",2"}, {"1,""Greeting""", "2,""Animal"""}, 2)
+        Using frm As frmMain = OpenGame()
+            Dim lstGames As New List(Of String)
+            For intGame As Integer = 1 To 4
+                lstGames.Add(Board(frm) & frm.lblClue.Text)
+                frm.btnNewGame.PerformClick()
+            Next
+            Assert.Equal({".....     .....     Clue: Greeting", "....      .......   Clue: Greeting",
+                          "...                 Clue: Animal", ".....     .....     Clue: Greeting"}, lstGames)
+        End Using
+    End Sub
+
     Private Shared Sub AssertGameOver(ByVal frm As frmMain)
         Assert.True(frm.Controls.OfType(Of Button)().Where(Function(btn) btn.Name.StartsWith("btnLetter")).All(Function(btn) Not btn.Enabled))
         Assert.False(frm.btnSolve.Enabled)
