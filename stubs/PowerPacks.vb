@@ -7,10 +7,6 @@ Public Class ShapeContainer
 
     Public ReadOnly Shapes As New ShapeCollection(Me)
 
-    Public Sub New()
-        DoubleBuffered = True
-    End Sub
-
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         For Each objShape As Shape In Shapes
