@@ -1,6 +1,6 @@
 Public Class GameTests
 
-    Private Shared ReadOnly Clues() As String = {"0,""NONE""", "1,""ANIMAL""", "2,""GREETING"""}
+    Private Shared ReadOnly Clues() As String = {"1,""ANIMAL""", "2,""GREETING"""}
 
     <Fact>
     Public Sub LoadLaysOutTheNextPuzzleWithItsClue()
