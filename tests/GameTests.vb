@@ -88,10 +88,7 @@ Public Class GameTests
         Dim frm As frmMain = OpenGame()
         Answer("Bad Puzzle", "No")
         frm.btnNewGame.PerformClick()
-        Assert.True(frm.IsDisposed)
-        Using frmNext As frmMain = OpenGame()
-            Assert.Equal("Clue: GREETING", frmNext.lblClue.Text)
-        End Using
+        AssertClosedAndTheNextStartGoesOnWithGreeting(frm)
     End Sub
 
     <Fact>
@@ -104,10 +101,7 @@ Public Class GameTests
 
         Answer("Exit", "Yes")
         frm.btnExit.PerformClick()
-        Assert.True(frm.IsDisposed)
-        Using frmNext As frmMain = OpenGame()
-            Assert.Equal("Clue: GREETING", frmNext.lblClue.Text)
-        End Using
+        AssertClosedAndTheNextStartGoesOnWithGreeting(frm)
     End Sub
 
     <Fact>
@@ -132,6 +126,13 @@ Public Class GameTests
             Next
             Assert.Equal({".....     .....     Clue: Greeting", "....      .......   Clue: Greeting",
                           "...                 Clue: Animal", ".....     .....     Clue: Greeting"}, lstGames)
+        End Using
+    End Sub
+
+    Private Shared Sub AssertClosedAndTheNextStartGoesOnWithGreeting(ByVal frm As frmMain)
+        Assert.True(frm.IsDisposed)
+        Using frmNext As frmMain = OpenGame()
+            Assert.Equal("Clue: GREETING", frmNext.lblClue.Text)
         End Using
     End Sub
 
