@@ -63,21 +63,21 @@ Public Class frmMain
             End If
         Next
         If blnFound = True Then
-            blnWinOrNot = True
+            blnWin = True
             ' Hidden labels are gaps between words, so only visible ones must be filled to win.
             For i = 1 To 20
                 lblPuzzleLetter = CType(GetControlByName(Me, "lblPuzzleLetter" & i), Label)
                 If lblPuzzleLetter.Visible = True Then
                     If lblPuzzleLetter.Text = "" Then
-                        blnWinOrNot = False
+                        blnWin = False
                         Exit For
                     End If
                 End If
             Next
-            If blnWinOrNot = True Then
+            If blnWin = True Then
                 lblWinLose.Text = "YOU WIN!"
                 mintGamesWon = mintGamesWon + 1
-                blnWin = True
+                blnWinOrNot = True
             End If
         Else
             mintErrorCount = mintErrorCount + 1
@@ -96,12 +96,12 @@ Public Class frmMain
                 Case 6
                     linLeg2.Visible = True
                     lblWinLose.Text = "YOU LOSE!"
-                    blnWin = True
+                    blnWinOrNot = True
             End Select
 
         End If
 
-        If blnWin = True Then
+        If blnWinOrNot = True Then
             mintGamesPlayed = mintGamesPlayed + 1
             lblGamesPlayed.Text = mintGamesPlayed
             lblGamesWon.Text = Format(mintGamesWon)
